@@ -47,7 +47,7 @@ Public Class Form1
         GEButton.Text = "CSV Export"
 
         ' Check for "ErrorReport.rpt"
-        rt = Dir$(DiPSDrive & "\dips\ErrorReport.rpt ", FileAttribute.Normal)
+        rt = Dir$(DiPSDrive & "\dips\ErrorReport.rpt", FileAttribute.Normal)
         If rt = "" Then
 
         Else
