@@ -22,7 +22,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.DordaRia.Form1
+            If Me.CommandLineArgs.Contains("/map") Then Me.MainForm = Global.DordaRia.MapWindow Else Me.MainForm = Global.DordaRia.Form1
         End Sub
     End Class
 End Namespace
