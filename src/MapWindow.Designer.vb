@@ -91,6 +91,7 @@ Partial Class MapWindow
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDENTOFCALLORDEPOTDataGridViewTextBoxColumn, Me.ADDRESSLINE1DataGridViewTextBoxColumn, Me.ADDRESSLINE2DataGridViewTextBoxColumn, Me.ADDRESSLINE3DataGridViewTextBoxColumn, Me.ADDRESSLINE4DataGridViewTextBoxColumn, Me.ADDRESSLINE5DataGridViewTextBoxColumn, Me.POSTCODEDataGridViewTextBoxColumn, Me.COUNTRYCODEDataGridViewTextBoxColumn, Me.TAGFIELDOFCALLORDEPOTDataGridViewTextBoxColumn, Me.ROUTESEQNODataGridViewTextBoxColumn, Me.TRIPSEQNODataGridViewTextBoxColumn, Me.LINKSEQNODataGridViewTextBoxColumn, Me.CUSTOMERSEQDataGridViewTextBoxColumn, Me.DEPARTUREDAYNAMEDataGridViewTextBoxColumn})
@@ -185,11 +186,6 @@ Partial Class MapWindow
         Me.DEPARTUREDAYNAMEDataGridViewTextBoxColumn.HeaderText = "DEPARTURE DAY NAME"
         Me.DEPARTUREDAYNAMEDataGridViewTextBoxColumn.Name = "DEPARTUREDAYNAMEDataGridViewTextBoxColumn"
         '
-        'ROUTESBindingSource
-        '
-        Me.ROUTESBindingSource.DataMember = "ROUTES"
-        Me.ROUTESBindingSource.DataSource = Me.BindingSource1
-        '
         'BindingSource1
         '
         Me.BindingSource1.DataSource = Me.__CUSTOM__DataSet
@@ -252,6 +248,11 @@ Partial Class MapWindow
         CType(Me.ROUTESBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.__CUSTOM__DataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        'ROUTESBindingSource (set last: Mono's BindingSource drops a DataMember that its DataSource doesn't list yet;
+        'and Mono's grid loses the rows that a Fill brings while its row for new records is current, so it has none)
+        '
+        Me.ROUTESBindingSource.DataMember = "ROUTES"
+        Me.ROUTESBindingSource.DataSource = Me.BindingSource1
         Me.ResumeLayout(False)
 
     End Sub
