@@ -8,6 +8,7 @@ dotnet build "$root/src/DordaRia.vbproj" -nologo -v q
 dotnet build "$root/stubs/SmsGateway/SmsGateway.vbproj" -nologo -v q
 folder=$(mktemp -d)
 sh "$root/stubs/sample.sh" "$folder"
+echo "Sample DiPS folder: $folder"
 mono "$root/stubs/SmsGateway/bin/Debug/net48/SmsGateway.exe" 8025 user,secret "$folder/sent.txt" &
 gateway=$!
 trap 'kill $gateway' EXIT
