@@ -56,31 +56,34 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    Public Sub IsotrakReportsAreExportedToOutOfDipsElseDips()
-        For Each report As String In {"Brarevo-Isotrak", "Brarevo-SundayRoutes-Isotrak"}
+    ' Picks each report, with OUTOFDIPS set and unset, and hands inspect the report, its records quoted as the
+    ' CSV export writes them, and the folder where the export belongs: OUTOFDIPS, else DIPS.
+    Private Shared Sub ChooseEachWay(reports As String(), inspect As Action(Of String, String(), String))
+        For Each report As String In reports
             For Each withOutOfDips As Boolean In {True, False}
                 Dim folder As String = MakeSample(withOutOfDips)
                 Using ChooseReport(folder, report)
                 End Using
-                Dim records As String() = File.ReadAllLines(folder & "/DiPS\DIPS\" & report & ".rpt").Skip(1).ToArray()
-                Dim export As String = folder & If(withOutOfDips, "/out", "/DiPS") & "\ISOTRAK-EXPORT.CSV"
-                Check("""" & records(0).Replace(",", """,""") & """", File.ReadAllLines(export)(0), report)
-                Check(records.Length, File.ReadAllLines(export).Length, report)
+                Dim records As String() = File.ReadAllLines(folder & "/DiPS\DIPS\" & report & ".rpt").Skip(1).Select(Function(r) """" & r.Replace(",", """,""") & """").ToArray()
+                inspect(report, records, folder & If(withOutOfDips, "/out", "/DiPS"))
             Next
         Next
     End Sub
 
+    Public Sub IsotrakReportsAreExportedToOutOfDipsElseDips()
+        ChooseEachWay({"Brarevo-Isotrak", "Brarevo-SundayRoutes-Isotrak"},
+                      Sub(report, records, exportFolder)
+                          Check(records(0), File.ReadAllLines(exportFolder & "\ISOTRAK-EXPORT.CSV")(0), report)
+                          Check(records.Length, File.ReadAllLines(exportFolder & "\ISOTRAK-EXPORT.CSV").Length, report)
+                      End Sub)
+    End Sub
+
     Public Sub TextReportsWriteTheTextMessagesFileWithItsHeading()
-        For Each report As String In {"DiPS EAT Text Report", "DiPS Drivers Text Report"}
-            For Each withOutOfDips As Boolean In {True, False}
-                Dim folder As String = MakeSample(withOutOfDips)
-                Using ChooseReport(folder, report)
-                End Using
-                Dim records As String() = File.ReadAllLines(folder & "/DiPS\DIPS\" & report & ".rpt").Skip(1).ToArray()
-                Dim expected As String = "msisdn,message" & vbCrLf & String.Concat(records.Select(Function(r) """" & r.Replace(",", """,""") & """" & Environment.NewLine))
-                Check(expected, File.ReadAllText(folder & If(withOutOfDips, "/out", "/DiPS") & "\dips_text_messages.CSV"), report)
-            Next
-        Next
+        ChooseEachWay({"DiPS EAT Text Report", "DiPS Drivers Text Report"},
+                      Sub(report, records, exportFolder)
+                          Dim expected As String = "msisdn,message" & vbCrLf & String.Concat(records.Select(Function(r) r & Environment.NewLine))
+                          Check(expected, File.ReadAllText(exportFolder & "\dips_text_messages.CSV"), report)
+                      End Sub)
     End Sub
 
     Public Sub PostcodeTimesIsExportedAsTextToTheMacFile()
