@@ -163,6 +163,7 @@ Public Class Form1
                 reportDiPS.ExportToDisk(ExportFormatType.CharacterSeparatedValues, CSVExport1)
             Catch ex As Exception
                 MsgBox("Cannot Open Export File - dips_text_messages.csv")
+                Exit Sub
             End Try
 
             ' Rewrite file with heading and commas
@@ -173,6 +174,7 @@ Public Class Form1
                 MyReader.Close()
             Catch ex As Exception
                 MsgBox("Cannot Open Export File - dips_text_messages.csv")
+                Exit Sub
             End Try
 
             Try
@@ -204,6 +206,7 @@ Public Class Form1
                 reportDiPS.ExportToDisk(ExportFormatType.Text, PostcodeMacFile)
             Catch ex As Exception
                 MsgBox("Cannot Open Export File - postcode_times.mac")
+                Exit Sub
             End Try
 
             Dim PostcodeRead As String = ""
@@ -214,6 +217,7 @@ Public Class Form1
                 MyReader.Close()
             Catch ex As Exception
                 MsgBox("Cannot Open Export File - postcode_times.mac")
+                Exit Sub
             End Try
 
             Try
@@ -234,17 +238,18 @@ Public Class Form1
         Dim DiPSExport2 As String
 
         If OutOfDiPSDrive = vbNullString Then
-            ExportLocation = DiPSDrive
+            ExportLocation = DiPSDrive & "\dips"
         Else
             ExportLocation = Environment.GetEnvironmentVariable("OUTOFDIPS")
         End If
 
-        DiPSExport2 = DiPSDrive & "\dips\DiPS_Export.CSV"
+        DiPSExport2 = ExportLocation & "\DiPS_Export.CSV"
 
         Try
             reportDiPS.ExportToDisk(ExportFormatType.CharacterSeparatedValues, DiPSExport2)
         Catch ex As Exception
             MsgBox("Cannot Open Export File - DiPS_Export.CSV")
+            Exit Sub
         End Try
 
         Dim HeadingLine As String = DiPSDrive & "\dips\DiPSHeader.CSV"
@@ -260,6 +265,7 @@ Public Class Form1
                 MyReader.Close()
             Catch ex As Exception
                 MsgBox("Cannot Open File with Header Line - DiPSHeader.CSV")
+                Exit Sub
             End Try
 
         End If
@@ -272,6 +278,7 @@ Public Class Form1
             MyReader.Close()
         Catch ex As Exception
             MsgBox("Cannot Open Export File - DiPS_Export.CSV")
+            Exit Sub
         End Try
 
         Try
@@ -280,6 +287,7 @@ Public Class Form1
             MyWriter.Close()
         Catch ex As Exception
             MsgBox("Cannot Write Header Line and Text to Export File")
+            Exit Sub
         End Try
 
 
@@ -295,7 +303,7 @@ Public Class Form1
         Dim Password As String
 
         ' The Uri of the HTTP API server
-        Dim bulk_uri As Uri = New Uri("http://www.bulksms.co.uk:5567/eapi/submission/send_batch/1/1.0")
+        Dim bulk_uri As Uri = New Uri("https://www.bulksms.co.uk/eapi/submission/send_batch/1/1.0")
 
         ' The payload containing the batch data.  This is prepared in the correct format for sending as
         ' a MIME-type URL-encoded stream of bytes.
@@ -359,21 +367,26 @@ Public Class Form1
         MyDefaultFile = TextData + "\dips_text_messages.CSV"
 
         Dim objReader As System.IO.StreamReader
-        objReader = System.IO.File.OpenText(MyDefaultFile)
+        Try
+            objReader = System.IO.File.OpenText(MyDefaultFile)
+        Catch ex As Exception
+            MsgBox("Cannot Open Export File - dips_text_messages.csv")
+            Exit Sub
+        End Try
 
-        Do While objReader.Peek <> -1
-            batch_data = batch_data + objReader.ReadLine() + vbLf
-        Loop
-        objReader.Close()
+        Try
+            Do While objReader.Peek <> -1
+                batch_data = batch_data + objReader.ReadLine() + vbLf
+            Loop
+        Finally
+            objReader.Close()
+        End Try
 
         Console.WriteLine(batch_data)
 
         ' Build the post data
         stringBuilder.Append("username=" + HttpUtility.UrlEncode(Username, Encoding.GetEncoding("ISO-8859-1")))
         stringBuilder.Append("&password=" + HttpUtility.UrlEncode(Password, Encoding.GetEncoding("ISO-8859-1")))
-
-        ' This will force test messages to always succeed
-        stringBuilder.Append("&test_always_succeed=1")
 
         stringBuilder.Append("&batch_data=" + HttpUtility.UrlEncode(batch_data, Encoding.GetEncoding("ISO-8859-1")))
         payload = Encoding.GetEncoding("ISO-8859-1").GetBytes(stringBuilder.ToString)
@@ -387,6 +400,8 @@ Public Class Form1
             payloadStream.Write(payload, 0, payload.Length)
         Catch e1 As Exception
             Console.WriteLine(e1.ToString())
+            MsgBox("Error sending message: " + e1.Message)
+            Exit Sub
         Finally
             If Not (payloadStream Is Nothing) Then payloadStream.Close()
         End Try
@@ -423,6 +438,7 @@ Public Class Form1
 
         Catch e2 As Exception
             Console.WriteLine(e2.ToString())
+            MsgBox("Error sending message: " + e2.Message)
         Finally
             If Not (response1 Is Nothing) Then response1.Close()
         End Try

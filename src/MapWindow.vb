@@ -18,10 +18,10 @@
         TextBoxPostCode.Text = Convert.ToString(DataGridView1.CurrentCell.Value)   'fills Text box with cell value from address table
         If TextBoxPostCode.Text = "" Then
             MsgBox("Please Select a Postcode Cell from The Table")
+            Exit Sub
         Else
             selposcode = TextBoxPostCode.Text
         End If
-        ' Still navigates when empty, with a blank query.
         WebBrowser1.Navigate(GEMapURL & selposcode)     'Navigate to selected address
 
 
@@ -52,8 +52,9 @@
         AddrLine3 = Convert.ToString(mypcell.Item(4).Value)
         AddrLine4 = Convert.ToString(mypcell.Item(5).Value)
         TextBoxPostCode.Text = AddrLine1 + "," + AddrLine2 + "," + AddrLine3 + "," + AddrLine4
-        If TextBoxPostCode.Text = "" Then
+        If TextBoxPostCode.Text.Replace(",", "") = "" Then
             MsgBox("Please Select a Row from The Table")
+            Exit Sub
         Else
             selposcode = TextBoxPostCode.Text
         End If

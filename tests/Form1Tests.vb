@@ -103,7 +103,7 @@ Public Class Form1Tests
         End Using
         Check("Data Exported to CSV", String.Join("|", Messages))
         Check("ROUTE,VEHICLE,CALL,POSTCODE,ARRIVAL" & vbCrLf & """MON"",""1"",""DEPOT"",""Route has no vehicle""" & Environment.NewLine & """TUE"",""2"",""STATION HOTEL"",""Call outside its time window""" & Environment.NewLine,
-              File.ReadAllText(folder & "/DiPS\dips\DiPS_Export.CSV"))
+              File.ReadAllText(folder & "/out\DiPS_Export.CSV"))
     End Sub
 
     Public Sub CsvExportWithoutHeaderFileOrReport()
@@ -114,10 +114,10 @@ Public Class Form1Tests
             AnswerDialogs()
             ClickToolButton(window, "GEButton")
         End Using
-        Check("""MON"",""1"",""DEPOT"",""Route has no vehicle""", File.ReadAllLines(folder & "/DiPS\dips\DiPS_Export.CSV")(0))
+        Check("""MON"",""1"",""DEPOT"",""Route has no vehicle""", File.ReadAllLines(folder & "/out\DiPS_Export.CSV")(0))
 
         File.Delete(folder & "/DiPS\dips\ErrorReport.rpt")
-        File.Delete(folder & "/DiPS\dips\DiPS_Export.CSV")
+        File.Delete(folder & "/out\DiPS_Export.CSV")
         Using window As New DordaRia.Form1
             window.Show()
             AnswerDialogs()

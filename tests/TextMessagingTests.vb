@@ -3,11 +3,15 @@ Public Class TextMessagingTests
     Private Shared gateway As Process
     Private Shared ReadOnly sentLog As String = Path.Combine(Path.GetTempPath(), "dordaria-sent-" & Guid.NewGuid().ToString("N") & ".txt")
 
-    ' The SMS gateway stand-in, for the account user,secret, listening where http_proxy points the program.
+    ' The SMS gateway stand-in, for the account user,secret, listening where http_proxy points the program, with
+    ' a certificate that this process trusts.
     Private Shared Sub StartGateway()
         If gateway IsNot Nothing Then Return
         Dim port As Integer = New Uri(Environment.GetEnvironmentVariable("http_proxy")).Port
-        gateway = Process.Start(New ProcessStartInfo("mono", """" & AppDomain.CurrentDomain.BaseDirectory & "SmsGateway.exe"" " & port & " user,secret """ & sentLog & """") With {.UseShellExecute = False})
+        Dim trust As String = Directory.CreateDirectory(sentLog & ".trust").FullName
+        Process.Start(New ProcessStartInfo("sh", """" & Root & "/stubs/SmsGateway/certificate.sh"" """ & trust & """") With {.UseShellExecute = False}).WaitForExit()
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", trust)
+        gateway = Process.Start(New ProcessStartInfo("mono", """" & AppDomain.CurrentDomain.BaseDirectory & "SmsGateway.exe"" " & port & " user,secret """ & sentLog & """ """ & trust & "/gateway.pfx""") With {.UseShellExecute = False})
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() gateway.Kill()
         For attempt As Integer = 1 To 100
             Try
@@ -26,7 +30,7 @@ Public Class TextMessagingTests
 
     ' Picks the EAT text report, which writes the batch, then clicks Text Messaging, answers its prompt
     ' and returns what the program printed.
-    Private Shared Function SendBatch(reply As Action(Of Form)) As String
+    Private Shared Function SendBatch(reply As Action(Of Form), Optional beforeSending As Action(Of String) = Nothing) As String
         StartGateway()
         Dim folder As String = MakeSample()
         Dim printed As New StringWriter, terminal As TextWriter = Console.Out
@@ -34,6 +38,7 @@ Public Class TextMessagingTests
             window.Show()
             AnswerDialogs(PickFile(folder & "/DiPS\DIPS\DiPS EAT Text Report.rpt"))
             ClickToolButton(window, "ChooseButton")
+            If beforeSending IsNot Nothing Then beforeSending(folder)
             AnswerDialogs(reply)
             Console.SetIn(New StringReader(""))
             Console.SetOut(printed)
@@ -64,6 +69,24 @@ Public Class TextMessagingTests
             Check("", SendBatch(reply))
             Check(0, Messages.Count)
         Next
+        Check(before, SentMessages().Length)
+    End Sub
+
+    Public Sub TextMessagingShowsWhyABatchWasNotSent()
+        Dim before As Integer = SentMessages().Length
+        SendBatch(TypeReply("user,secret"), Sub(folder) File.Delete(folder & "/out\dips_text_messages.CSV"))
+        Check("Cannot Open Export File - dips_text_messages.csv", String.Join("|", Messages))
+        ' The gateway can't record the batch when its log is a folder, and answers HTTP 500.
+        File.AppendAllText(sentLog, "")
+        File.Move(sentLog, sentLog & ".kept")
+        Directory.CreateDirectory(sentLog)
+        Try
+            SendBatch(TypeReply("user,secret"))
+        Finally
+            Directory.Delete(sentLog)
+            File.Move(sentLog & ".kept", sentLog)
+        End Try
+        Check("Error sending message: The remote server returned an error: (500) Internal Server Error.", String.Join("|", Messages))
         Check(before, SentMessages().Length)
     End Sub
 End Class
