@@ -95,7 +95,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChooseButton.Click
+    Private Sub ChooseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChooseButton.Click
         Dim rt As String
 
         OpenFileDialog1.FileName = "DiPSReport.rpt"
