@@ -132,15 +132,15 @@ Public Class Form1
         If reportDiPS.FileName = rt + "\DIPS\Brarevo-Isotrak.rpt" Or _
             reportDiPS.FileName = rt + "\DIPS\Brarevo-SundayRoutes-Isotrak.rpt" Then
 
-            Dim ExportLocation1 As String
-            Dim ExportLocation2 As String = Environment.GetEnvironmentVariable("OUTOFDIPS")
-            If ExportLocation2 = vbNullString Then
-                ExportLocation1 = DiPSDrive
+            Dim ExportLocation As String
+            Dim OutOfDiPSDrive As String = Environment.GetEnvironmentVariable("OUTOFDIPS")
+            If OutOfDiPSDrive = vbNullString Then
+                ExportLocation = DiPSDrive
             Else
-                ExportLocation1 = Environment.GetEnvironmentVariable("OUTOFDIPS")
+                ExportLocation = Environment.GetEnvironmentVariable("OUTOFDIPS")
             End If
 
-            Dim IsotrakExport = ExportLocation1 & "\ISOTRAK-EXPORT.CSV"
+            Dim IsotrakExport = ExportLocation & "\ISOTRAK-EXPORT.CSV"
             reportDiPS.ExportToDisk(ExportFormatType.CharacterSeparatedValues, IsotrakExport)
 
         End If
@@ -149,18 +149,18 @@ Public Class Form1
             Or reportDiPS.FileName = rt + "\DIPS\DiPS Drivers Text Report.rpt" Then
 
             Dim ExportLocation As String
-            Dim ExportLocation2 As String = Environment.GetEnvironmentVariable("OUTOFDIPS")
-            If ExportLocation2 = vbNullString Then
+            Dim OutOfDiPSDrive As String = Environment.GetEnvironmentVariable("OUTOFDIPS")
+            If OutOfDiPSDrive = vbNullString Then
                 ExportLocation = DiPSDrive
             Else
                 ExportLocation = Environment.GetEnvironmentVariable("OUTOFDIPS")
             End If
 
             Dim TextMessages As String
-            Dim CSVExport1 = ExportLocation & "\dips_text_messages.CSV"
+            Dim CSVExport = ExportLocation & "\dips_text_messages.CSV"
 
             Try
-                reportDiPS.ExportToDisk(ExportFormatType.CharacterSeparatedValues, CSVExport1)
+                reportDiPS.ExportToDisk(ExportFormatType.CharacterSeparatedValues, CSVExport)
             Catch ex As Exception
                 MsgBox("Cannot Open Export File - dips_text_messages.csv")
                 Exit Sub
@@ -169,7 +169,7 @@ Public Class Form1
             ' Rewrite file with heading and commas
             TextMessages = ""
             Try
-                Dim MyReader As New System.IO.StreamReader(CSVExport1)
+                Dim MyReader As New System.IO.StreamReader(CSVExport)
                 TextMessages = MyReader.ReadToEnd
                 MyReader.Close()
             Catch ex As Exception
@@ -178,7 +178,7 @@ Public Class Form1
             End Try
 
             Try
-                Dim MyWriter As New System.IO.StreamWriter(CSVExport1)
+                Dim MyWriter As New System.IO.StreamWriter(CSVExport)
                 MyWriter.Write("msisdn,message" + vbCrLf + TextMessages)
                 MyWriter.Close()
             Catch ex As Exception
@@ -235,7 +235,7 @@ Public Class Form1
     Private Sub GEButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GEButton.Click
         Dim OutOfDiPSDrive As String = Environment.GetEnvironmentVariable("OUTOFDIPS")
         Dim ExportLocation As String
-        Dim DiPSExport2 As String
+        Dim DiPSExport As String
 
         If OutOfDiPSDrive = vbNullString Then
             ExportLocation = DiPSDrive & "\dips"
@@ -243,24 +243,24 @@ Public Class Form1
             ExportLocation = Environment.GetEnvironmentVariable("OUTOFDIPS")
         End If
 
-        DiPSExport2 = ExportLocation & "\DiPS_Export.CSV"
+        DiPSExport = ExportLocation & "\DiPS_Export.CSV"
 
         Try
-            reportDiPS.ExportToDisk(ExportFormatType.CharacterSeparatedValues, DiPSExport2)
+            reportDiPS.ExportToDisk(ExportFormatType.CharacterSeparatedValues, DiPSExport)
         Catch ex As Exception
             MsgBox("Cannot Open Export File - DiPS_Export.CSV")
             Exit Sub
         End Try
 
-        Dim HeadingLine As String = DiPSDrive & "\dips\DiPSHeader.CSV"
+        Dim HeadingFile As String = DiPSDrive & "\dips\DiPSHeader.CSV"
 
         Dim CSVHeading As String = ""
 
         ' if Headering File Exists
-        If System.IO.File.Exists(HeadingLine) Then
+        If System.IO.File.Exists(HeadingFile) Then
 
             Try
-                Dim MyReader As New System.IO.StreamReader(HeadingLine)
+                Dim MyReader As New System.IO.StreamReader(HeadingFile)
                 CSVHeading = MyReader.ReadToEnd
                 MyReader.Close()
             Catch ex As Exception
@@ -273,7 +273,7 @@ Public Class Form1
         Dim DiPSExportString As String = ""
 
         Try
-            Dim MyReader As New System.IO.StreamReader(DiPSExport2)
+            Dim MyReader As New System.IO.StreamReader(DiPSExport)
             DiPSExportString = MyReader.ReadToEnd
             MyReader.Close()
         Catch ex As Exception
@@ -282,7 +282,7 @@ Public Class Form1
         End Try
 
         Try
-            Dim MyWriter As New System.IO.StreamWriter(DiPSExport2)
+            Dim MyWriter As New System.IO.StreamWriter(DiPSExport)
             MyWriter.Write(CSVHeading + DiPSExportString)
             MyWriter.Close()
         Catch ex As Exception
@@ -329,8 +329,8 @@ Public Class Form1
 
         ' The path to the file containing the batch to send
 
+        Dim OutOfDiPSDrive As String
         Dim ExportLocation As String
-        Dim TextData As String
 
         ' Create the request object
         request = CType(WebRequest.Create(bulk_uri), HttpWebRequest)
@@ -357,14 +357,14 @@ Public Class Form1
         Username = MyArray(0)
         Password = MyArray(1)
 
-        ExportLocation = Environment.GetEnvironmentVariable("OUTOFDIPS")
-        If ExportLocation = vbNullString Then
-            TextData = DiPSDrive
+        OutOfDiPSDrive = Environment.GetEnvironmentVariable("OUTOFDIPS")
+        If OutOfDiPSDrive = vbNullString Then
+            ExportLocation = DiPSDrive
         Else
-            TextData = Environment.GetEnvironmentVariable("OUTOFDIPS")
+            ExportLocation = Environment.GetEnvironmentVariable("OUTOFDIPS")
         End If
 
-        MyDefaultFile = TextData + "\dips_text_messages.CSV"
+        MyDefaultFile = ExportLocation + "\dips_text_messages.CSV"
 
         Dim objReader As System.IO.StreamReader
         Try
@@ -407,13 +407,13 @@ Public Class Form1
         End Try
 
         ' The response object returned from the server
-        Dim response1 As HttpWebResponse = Nothing
+        Dim response As HttpWebResponse = Nothing
 
         ' Send the request to the server and attempt to get response
         Try
 
-            response1 = request.GetResponse()
-            responseStream = New StreamReader(response1.GetResponseStream())
+            response = request.GetResponse()
+            responseStream = New StreamReader(response.GetResponseStream())
 
             ' Read response into a string
             responseString = responseStream.ReadToEnd()
@@ -440,7 +440,7 @@ Public Class Form1
             Console.WriteLine(e2.ToString())
             MsgBox("Error sending message: " + e2.Message)
         Finally
-            If Not (response1 Is Nothing) Then response1.Close()
+            If Not (response Is Nothing) Then response.Close()
         End Try
 
         Console.ReadLine()
