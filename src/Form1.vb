@@ -54,10 +54,9 @@ Public Class Form1
 
             reportDiPS.FileName = DiPSDrive & "\dips\ErrorReport.rpt"
 
-            Dim myTableLogonInfo As New TableLogOnInfo
+            Dim myTableLogonInfo As TableLogOnInfo
             myTableLogonInfo = reportDiPS.Database.Tables(1).LogOnInfo 'In this case LogOnInfo is the second table in the report.
 
-            myConnectionInfo = New ConnectionInfo
             myConnectionInfo = reportDiPS.Database.Tables(1).LogOnInfo.ConnectionInfo
             myConnectionInfo.ServerName = DiPSDrive & "\dips\__CUSTOM__.mdb"
 
@@ -113,10 +112,9 @@ Public Class Form1
 
         Dim myConnectionInfo As ConnectionInfo
 
-        Dim myTableLogonInfo As New TableLogOnInfo
+        Dim myTableLogonInfo As TableLogOnInfo
         myTableLogonInfo = reportDiPS.Database.Tables(1).LogOnInfo 'In this case LogOnInfo is the second table in the report.
 
-        myConnectionInfo = New ConnectionInfo
         myConnectionInfo = reportDiPS.Database.Tables(1).LogOnInfo.ConnectionInfo
         myConnectionInfo.ServerName = DiPSDrive & "\dips\__CUSTOM__.mdb"
 
@@ -191,14 +189,7 @@ Public Class Form1
 
         If reportDiPS.FileName = rt + "\DIPS\Postcode Times.rpt" Then
 
-            Dim ExportLocation As String
             Dim PostcodeMacFile As String
-            Dim ExportLocation2 As String = Environment.GetEnvironmentVariable("DIPS")
-            If ExportLocation2 = vbNullString Then
-                ExportLocation = DiPSDrive
-            Else
-                ExportLocation = Environment.GetEnvironmentVariable("DIPS")
-            End If
 
             PostcodeMacFile = DiPSDrive & "\dips\postcode_times.mac"
 
