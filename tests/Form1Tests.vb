@@ -73,8 +73,9 @@ Public Class Form1Tests
     Public Sub IsotrakReportsAreExportedToOutOfDipsElseDips()
         ChooseEachWay({"Brarevo-Isotrak", "Brarevo-SundayRoutes-Isotrak"},
                       Sub(report, records, exportFolder)
-                          Check(records(0), File.ReadAllLines(exportFolder & "\ISOTRAK-EXPORT.CSV")(0), report)
-                          Check(records.Length, File.ReadAllLines(exportFolder & "\ISOTRAK-EXPORT.CSV").Length, report)
+                          Dim exported As String() = File.ReadAllLines(exportFolder & "\ISOTRAK-EXPORT.CSV")
+                          Check(records(0), exported(0), report)
+                          Check(records.Length, exported.Length, report)
                       End Sub)
     End Sub
 
